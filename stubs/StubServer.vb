@@ -247,7 +247,7 @@ Public Class StubServer
 
     Private Shared Function Fault(ByVal message As String) As String
         Return "<soap:Envelope xmlns:soap=""" & SoapNamespace & """><soap:Body><soap:Fault><faultcode>soap:Client</faultcode><faultstring>" &
-            System.Security.SecurityElement.Escape(message) & "</faultstring></soap:Fault></soap:Body></soap:Envelope>"
+            System.Security.SecurityElement.Escape(message) & "</faultstring><detail /></soap:Fault></soap:Body></soap:Envelope>"
     End Function
 
     Private Shared Function Child(ByVal operation As XmlElement, ByVal name As String) As String
