@@ -77,7 +77,7 @@ Public Class StubServer
         Dim reply As New DataSet("response")
         Select Case family
             Case "Credits"
-                Dim credits As DataTable = NewTable(reply, "credits", "credits")
+                Dim credits As DataTable = NewTable(reply, "credits", "balance")
                 credits.Rows.Add(account("credits"))
             Case "Send"
                 Send(request, account, reply)
