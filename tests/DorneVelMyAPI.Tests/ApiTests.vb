@@ -28,6 +28,7 @@ Public Class ApiTests
             AddHandler client.Credits_DSCompleted, Sub(sender, e) completed.SetResult(e)
             client.Credits_DSAsync(User, Password)
 
+            Assert.Same(completed.Task, Await Task.WhenAny(completed.Task, Task.Delay(10000)))
             Dim args As Credits_DSCompletedEventArgs = Await completed.Task
             Assert.Equal("100", args.Result.Tables("credits").Rows(0)("balance"))
         End Using
@@ -40,6 +41,7 @@ Public Class ApiTests
             AddHandler client.Credits_STRCompleted, Sub(sender, e) completed.SetResult(e)
             client.Credits_STRAsync(User, "wrong")
 
+            Assert.Same(completed.Task, Await Task.WhenAny(completed.Task, Task.Delay(10000)))
             Dim args As Credits_STRCompletedEventArgs = Await completed.Task
             Assert.Contains("Invalid Username or Password", Assert.IsType(Of SoapException)(args.Error).Message)
             Assert.Throws(Of Reflection.TargetInvocationException)(Function() args.Result)
@@ -55,6 +57,7 @@ Public Class ApiTests
             client.Sent_STR_ZIPAsync(User, Password, "<sent />", state)
             client.CancelAsync(state)
 
+            Assert.Same(completed.Task, Await Task.WhenAny(completed.Task, Task.Delay(10000)))
             Dim args As Sent_STR_ZIPCompletedEventArgs = Await completed.Task
             Assert.True(args.Cancelled)
             Assert.Same(state, args.UserState)
