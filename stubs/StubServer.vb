@@ -46,8 +46,8 @@ Public Class StubServer
             If context.Request.Url.AbsolutePath <> ServicePath Then Throw New InvalidOperationException("No service at " & context.Request.Url.AbsolutePath)
             Dim envelope As New XmlDocument
             envelope.Load(context.Request.InputStream)
-            Dim body0 As XmlNode = envelope.GetElementsByTagName("Body", SoapNamespace)(0)
-            Dim operation As XmlElement = body0.ChildNodes.OfType(Of XmlElement)().First()
+            Dim soapBody As XmlNode = envelope.GetElementsByTagName("Body", SoapNamespace)(0)
+            Dim operation As XmlElement = soapBody.ChildNodes.OfType(Of XmlElement)().First()
             body = Respond(operation)
         Catch ex As Exception
             status = 500
