@@ -178,9 +178,9 @@ Public Class StubServer
     ''' writing dates with the date_format setting.
     ''' </summary>
     Private Sub Project(ByVal request As DataSet, ByVal rows As IEnumerable(Of DataRow), ByVal cols As String, ByVal source As DataTable, ByVal reply As DataSet)
-        Dim names As IEnumerable(Of String) = cols.Split(","c).Select(Function(n) n.Trim()).Where(Function(n) source.Columns.Contains(n)).
-            Select(Function(n) source.Columns(n).ColumnName).Distinct()
-        If Not names.Any() Then names = source.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName)
+        Dim names() As String = cols.Split(","c).Select(Function(n) n.Trim()).Where(Function(n) source.Columns.Contains(n)).
+            Select(Function(n) source.Columns(n).ColumnName).Distinct().ToArray()
+        If names.Length = 0 Then names = source.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).ToArray()
         Dim format As String = Setting(request, "date_format", "yyyy-MM-dd HH:mm:ss")
         Dim table As DataTable = NewTable(reply, source.TableName, String.Join(",", names))
         For Each row As DataRow In rows
