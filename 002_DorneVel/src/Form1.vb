@@ -245,11 +245,10 @@ Public Class Form1
         ' DBNull and is left out of the XML. Changing "" to unassigned therefore changes what the
         ' service receives.
         setSetting("default_senderid") = ""
-        ' No culture is given, so "/" and "MMM" follow the current culture, and the date separator
-        ' and month abbreviation vary with the machine's locale. The ":" in "HH:mm" likewise
-        ' becomes the culture's time separator.
-        setSetting("default_date") = DateTime.Now.ToString("dd/MMM/yyyy")
-        setSetting("default_time") = DateTime.Now.ToString("HH:mm")
+        ' The invariant culture keeps "/", "MMM" and ":" the same on every machine, whatever its
+        ' locale.
+        setSetting("default_date") = DateTime.Now.ToString("dd/MMM/yyyy", Globalization.CultureInfo.InvariantCulture)
+        setSetting("default_time") = DateTime.Now.ToString("HH:mm", Globalization.CultureInfo.InvariantCulture)
         setSetting("default_data1") = "This is a test message. If data is not specified for data1 for an entry this is selected"
         setSetting("default_data2") = ""
         setSetting("default_flash") = "False"
@@ -277,7 +276,7 @@ Public Class Form1
         Dim rowEntry As DataRow = dtEntries.NewRow
         rowEntry("senderid") = "Test me"
         rowEntry("numto") = txt_number.Text
-        rowEntry("time") = DateTime.Now.ToString("HH:mm")
+        rowEntry("time") = DateTime.Now.ToString("HH:mm", Globalization.CultureInfo.InvariantCulture)
         rowEntry("data1") = "This is a test message 1!"
         rowEntry("data2") = ""
         rowEntry("flash") = "False"
@@ -291,7 +290,7 @@ Public Class Form1
         Dim rowEntry2 As DataRow = dtEntries.NewRow
         rowEntry2("senderid") = "Test me"
         rowEntry2("numto") = txt_number.Text
-        rowEntry2("time") = DateTime.Now.ToString("HH:mm")
+        rowEntry2("time") = DateTime.Now.ToString("HH:mm", Globalization.CultureInfo.InvariantCulture)
         rowEntry2("data1") = ""
         rowEntry2("data2") = ""
         rowEntry2("flash") = "False"
@@ -303,7 +302,7 @@ Public Class Form1
         Dim rowEntry3 As DataRow = dtEntries.NewRow
         rowEntry3("senderid") = "Test me"
         rowEntry3("numto") = txt_number.Text
-        rowEntry3("time") = DateTime.Now.ToString("HH:mm")
+        rowEntry3("time") = DateTime.Now.ToString("HH:mm", Globalization.CultureInfo.InvariantCulture)
         rowEntry3("data1") = "Contact name"
         rowEntry3("data2") = txt_number.Text
         rowEntry3("flash") = "False"
@@ -319,7 +318,7 @@ Public Class Form1
         ' shorter than four characters throws ArgumentOutOfRangeException here, after the empty
         ' check has passed and before anything is sent.
         rowEntry4("numto") = txt_number.Text.Substring(4)
-        rowEntry4("time") = DateTime.Now.ToString("HH:mm")
+        rowEntry4("time") = DateTime.Now.ToString("HH:mm", Globalization.CultureInfo.InvariantCulture)
         rowEntry4("data1") = "Click here for AlbeMex"
         rowEntry4("data2") = "http://www.albemex.com"
         rowEntry4("flash") = "False"
@@ -357,8 +356,8 @@ Public Class Form1
         strSenddata &= "<return_credits>True</return_credits>"
         strSenddata &= "<return_entries_success_status>True</return_entries_success_status>"
         strSenddata &= "<return_entries_failed_status>True</return_entries_failed_status>"
-        strSenddata &= "<default_date>" & DateTime.Now.ToString("dd/MMM/yyyy") & "</default_date>"
-        strSenddata &= "<default_time>" & DateTime.Now.ToString("HH:mm") & "</default_time>"
+        strSenddata &= "<default_date>" & DateTime.Now.ToString("dd/MMM/yyyy", Globalization.CultureInfo.InvariantCulture) & "</default_date>"
+        strSenddata &= "<default_time>" & DateTime.Now.ToString("HH:mm", Globalization.CultureInfo.InvariantCulture) & "</default_time>"
         strSenddata &= "</settings>"
         strSenddata &= "<entries>"
         strSenddata &= "<numto>" & txt_number.Text & "</numto>"
@@ -393,8 +392,8 @@ Public Class Form1
         strSenddata &= "<return_entries_success_status>True</return_entries_success_status>"
         strSenddata &= "<return_entries_failed_status>True</return_entries_failed_status>"
         strSenddata &= "<default_data1>This is a default message</default_data1>"
-        strSenddata &= "<default_date>" & DateTime.Now.ToString("dd/MMM/yyyy") & "</default_date>"
-        strSenddata &= "<default_time>" & DateTime.Now.ToString("HH:mm") & "</default_time>"
+        strSenddata &= "<default_date>" & DateTime.Now.ToString("dd/MMM/yyyy", Globalization.CultureInfo.InvariantCulture) & "</default_date>"
+        strSenddata &= "<default_time>" & DateTime.Now.ToString("HH:mm", Globalization.CultureInfo.InvariantCulture) & "</default_time>"
         strSenddata &= "</settings>"
         strSenddata &= "<entries>"
         strSenddata &= "<numto>" & txt_number.Text & "</numto>"
@@ -447,8 +446,8 @@ Public Class Form1
         setSetting("return_entries_success_status") = "True"
         setSetting("return_entries_failed_status") = "True"
         setSetting("default_senderid") = ""
-        setSetting("default_date") = DateTime.Now.ToString("dd/MMM/yyyy")
-        setSetting("default_time") = DateTime.Now.ToString("HH:mm")
+        setSetting("default_date") = DateTime.Now.ToString("dd/MMM/yyyy", Globalization.CultureInfo.InvariantCulture)
+        setSetting("default_time") = DateTime.Now.ToString("HH:mm", Globalization.CultureInfo.InvariantCulture)
         setSetting("default_data1") = "This is a test message. If data is not specified for data1 for an entry this is selected"
         setSetting("default_data2") = ""
         setSetting("default_flash") = "False"
@@ -471,7 +470,7 @@ Public Class Form1
         Dim rowEntry As DataRow = dtEntries.NewRow
         rowEntry("senderid") = "Test me"
         rowEntry("numto") = txt_number.Text
-        rowEntry("time") = DateTime.Now.ToString("HH:mm")
+        rowEntry("time") = DateTime.Now.ToString("HH:mm", Globalization.CultureInfo.InvariantCulture)
         rowEntry("data1") = "This is a test message 1!"
         rowEntry("data2") = ""
         rowEntry("flash") = "False"
@@ -483,7 +482,7 @@ Public Class Form1
         Dim rowEntry2 As DataRow = dtEntries.NewRow
         rowEntry2("senderid") = "Test me"
         rowEntry2("numto") = txt_number.Text
-        rowEntry2("time") = DateTime.Now.ToString("HH:mm")
+        rowEntry2("time") = DateTime.Now.ToString("HH:mm", Globalization.CultureInfo.InvariantCulture)
         rowEntry2("data1") = ""
         rowEntry2("data2") = ""
         rowEntry2("flash") = "False"
@@ -495,7 +494,7 @@ Public Class Form1
         Dim rowEntry3 As DataRow = dtEntries.NewRow
         rowEntry3("senderid") = "Test me"
         rowEntry3("numto") = txt_number.Text
-        rowEntry3("time") = DateTime.Now.ToString("HH:mm")
+        rowEntry3("time") = DateTime.Now.ToString("HH:mm", Globalization.CultureInfo.InvariantCulture)
         rowEntry3("data1") = "Contact name"
         rowEntry3("data2") = txt_number.Text
         rowEntry3("flash") = "False"
@@ -507,7 +506,7 @@ Public Class Form1
         Dim rowEntry4 As DataRow = dtEntries.NewRow
         rowEntry4("senderid") = "Test me"
         rowEntry4("numto") = txt_number.Text.Substring(4)
-        rowEntry4("time") = DateTime.Now.ToString("HH:mm")
+        rowEntry4("time") = DateTime.Now.ToString("HH:mm", Globalization.CultureInfo.InvariantCulture)
         rowEntry4("data1") = "Click here for AlbeMex"
         rowEntry4("data2") = "http://www.albemex.com"
         rowEntry4("flash") = "False"
@@ -546,8 +545,8 @@ Public Class Form1
         strSenddata &= "<return_credits>True</return_credits>"
         strSenddata &= "<return_entries_success_status>True</return_entries_success_status>"
         strSenddata &= "<return_entries_failed_status>True</return_entries_failed_status>"
-        strSenddata &= "<default_date>" & DateTime.Now.ToString("dd/MMM/yyyy") & "</default_date>"
-        strSenddata &= "<default_time>" & DateTime.Now.ToString("HH:mm") & "</default_time>"
+        strSenddata &= "<default_date>" & DateTime.Now.ToString("dd/MMM/yyyy", Globalization.CultureInfo.InvariantCulture) & "</default_date>"
+        strSenddata &= "<default_time>" & DateTime.Now.ToString("HH:mm", Globalization.CultureInfo.InvariantCulture) & "</default_time>"
         strSenddata &= "</settings>"
         strSenddata &= "<entries>"
         strSenddata &= "<numto>" & txt_number.Text & "</numto>"
@@ -562,8 +561,7 @@ Public Class Form1
         txt_send_results.AppendText("Output:" & vbCrLf)
 
         Using api As New MyAPI_Fix
-            ' Read from the inside out: GetBytes, Zip, Send_ZIP_ZIP, Unzip, GetString. When Unzip
-            ' fails it returns Nothing, and that value is passed straight to GetString.
+            ' Read from the inside out: GetBytes, Zip, Send_ZIP_ZIP, Unzip, GetString.
             txt_send_results.AppendText(System.Text.Encoding.UTF8.GetString(Unzip(api.Send_ZIP_ZIP(txt_username.Text, txt_password.Text, Zip(System.Text.Encoding.UTF8.GetBytes(strSenddata))))))
         End Using
 
@@ -992,9 +990,9 @@ Public Class Form1
     End Function
 
     ''' <summary>
-    ''' Decompresses a buffer laid out the way Zip produces it. Any exception is caught and Nothing
-    ''' is returned, including input shorter than five bytes, where the Position assignment below
-    ''' goes negative.
+    ''' Decompresses a buffer laid out the way Zip produces it. Any exception is passed on as
+    ''' the cause of an InvalidDataException, including input shorter than five bytes, where the
+    ''' Position assignment below goes negative.
     ''' </summary>
     Public Function Unzip(ByVal CompressedByte As Byte()) As Byte()
         Try
@@ -1013,14 +1011,21 @@ Public Class Form1
             ' An upper bound of iDestinationSize - 1 gives exactly iDestinationSize bytes. A size
             ' of 0 gives Dim (-1), which is an empty array.
             Dim unzippedData(iDestinationSize - 1) As Byte
-            unzipStream.Read(unzippedData, 0, iDestinationSize)
+            ' One Read may deliver only part of the data, so read until it is all there or the
+            ' stream ends.
+            Dim iRead As Integer = 0
+            Dim iChunk As Integer
+            Do
+                iChunk = unzipStream.Read(unzippedData, iRead, iDestinationSize - iRead)
+                iRead += iChunk
+            Loop While iChunk > 0 AndAlso iRead < iDestinationSize
 
             unzipStream.Dispose()
             mStream.Dispose()
 
             Return unzippedData
         Catch ex As Exception
-            Return Nothing
+            Throw New IO.InvalidDataException("The zipped reply could not be decompressed.", ex)
         End Try
     End Function
 End Class

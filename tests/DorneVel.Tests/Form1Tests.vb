@@ -141,7 +141,7 @@ Public Class Form1Tests
         Dim bytes() As Byte = Text.Encoding.UTF8.GetBytes("<senddata><entries><numto>1</numto></entries></senddata>")
 
         Assert.Equal(bytes, form.Unzip(form.Zip(bytes)))
-        Assert.Null(form.Unzip(New Byte() {31, 139, 8}))
+        Assert.Throws(Of IO.InvalidDataException)(Function() form.Unzip(New Byte() {31, 139, 8}))
     End Sub
 
 End Class
