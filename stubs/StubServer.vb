@@ -19,10 +19,7 @@ Public Class StubServer
 
     Public Sub New(ByVal storePath As String)
         store.ReadXml(storePath)
-        Dim sent As DataTable = store.Tables.Add("sent")
-        For Each name As String In "sentid,eventid,smstype,numto,data,flash,customerid,status,statusdate".Split(","c)
-            sent.Columns.Add(name)
-        Next
+        NewTable(store, "sent", "sentid,eventid,smstype,numto,data,flash,customerid,status,statusdate")
     End Sub
 
     Public Sub Start(ByVal port As Integer)
