@@ -622,7 +622,7 @@ Public Class Form1
     End Sub
 
     Private Sub but_shortcode_ds_ds_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles but_shortcode_ds_ds.Click
-        Dim dsReply As New DataSet("options")
+        Dim dsOptions As New DataSet("options")
         Dim dtSetting As New DataTable("settings")
         dtSetting.Columns.Add("cols_returned")
         dtSetting.Columns.Add("date_format")
@@ -630,19 +630,19 @@ Public Class Form1
         setSetting("cols_returned") = "shortcode,enddate,posturl"
         setSetting("date_format") = "yyyyMMddHHmmss"
         dtSetting.Rows.Add(setSetting)
-        dsReply.Tables.Add(dtSetting)
+        dsOptions.Tables.Add(dtSetting)
 
         txt_shortcode_result.Text = "Input:" & vbCrLf
-        txt_shortcode_result.AppendText(dsReply.GetXml & vbCrLf & vbCrLf)
+        txt_shortcode_result.AppendText(dsOptions.GetXml & vbCrLf & vbCrLf)
         txt_shortcode_result.AppendText("Output:" & vbCrLf)
 
         Using api As New MyAPI_Fix
-            txt_shortcode_result.AppendText(api.ShortCode_DS_DS(txt_username.Text, txt_password.Text, dsReply).GetXml)
+            txt_shortcode_result.AppendText(api.ShortCode_DS_DS(txt_username.Text, txt_password.Text, dsOptions).GetXml)
         End Using
     End Sub
 
     Private Sub but_shortcode_ds_str_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles but_shortcode_ds_str.Click
-        Dim dsReply As New DataSet("options")
+        Dim dsOptions As New DataSet("options")
         Dim dtSetting As New DataTable("settings")
         dtSetting.Columns.Add("cols_returned")
         dtSetting.Columns.Add("date_format")
@@ -650,14 +650,14 @@ Public Class Form1
         setSetting("cols_returned") = "shortcode,enddate,posturl"
         setSetting("date_format") = "yyyyMMddHHmmss"
         dtSetting.Rows.Add(setSetting)
-        dsReply.Tables.Add(dtSetting)
+        dsOptions.Tables.Add(dtSetting)
 
         txt_shortcode_result.Text = "Input:" & vbCrLf
-        txt_shortcode_result.AppendText(dsReply.GetXml & vbCrLf & vbCrLf)
+        txt_shortcode_result.AppendText(dsOptions.GetXml & vbCrLf & vbCrLf)
         txt_shortcode_result.AppendText("Output:" & vbCrLf)
 
         Using api As New MyAPI_Fix
-            txt_shortcode_result.AppendText(api.ShortCode_DS_STR(txt_username.Text, txt_password.Text, dsReply))
+            txt_shortcode_result.AppendText(api.ShortCode_DS_STR(txt_username.Text, txt_password.Text, dsOptions))
         End Using
     End Sub
 
@@ -805,7 +805,7 @@ Public Class Form1
     ''' different date_format.
     ''' </summary>
     Private Sub but_shortcode_get_ds_ds_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles but_shortcode_get_ds_ds.Click
-        Dim dsReply As New DataSet("options")
+        Dim dsOptions As New DataSet("options")
         Dim dtSetting As New DataTable("settings")
         dtSetting.Columns.Add("id")
         dtSetting.Columns.Add("date_format")
@@ -813,14 +813,14 @@ Public Class Form1
         setSetting("id") = "0"
         setSetting("date_format") = "yyyyMMddHHmmss"
         dtSetting.Rows.Add(setSetting)
-        dsReply.Tables.Add(dtSetting)
+        dsOptions.Tables.Add(dtSetting)
 
         txt_shortcode_get_result.Text = "Input:" & vbCrLf
-        txt_shortcode_get_result.AppendText(dsReply.GetXml & vbCrLf & vbCrLf)
+        txt_shortcode_get_result.AppendText(dsOptions.GetXml & vbCrLf & vbCrLf)
         txt_shortcode_get_result.AppendText("Output:" & vbCrLf)
 
         Using api As New MyAPI_Fix
-            txt_shortcode_get_result.AppendText(api.ShortCode_Get_DS_DS(txt_username.Text, txt_password.Text, dsReply).GetXml)
+            txt_shortcode_get_result.AppendText(api.ShortCode_Get_DS_DS(txt_username.Text, txt_password.Text, dsOptions).GetXml)
         End Using
     End Sub
 
@@ -861,7 +861,7 @@ Public Class Form1
     End Sub
 
     Private Sub but_shortcode_get_ds_str_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles but_shortcode_get_ds_str.Click
-        Dim dsReply As New DataSet("options")
+        Dim dsOptions As New DataSet("options")
         Dim dtSetting As New DataTable("settings")
         dtSetting.Columns.Add("id")
         dtSetting.Columns.Add("date_format")
@@ -869,14 +869,14 @@ Public Class Form1
         setSetting("id") = "0"
         setSetting("date_format") = "yyyyMMddHHmmss"
         dtSetting.Rows.Add(setSetting)
-        dsReply.Tables.Add(dtSetting)
+        dsOptions.Tables.Add(dtSetting)
 
         txt_shortcode_get_result.Text = "Input:" & vbCrLf
-        txt_shortcode_get_result.AppendText(dsReply.GetXml & vbCrLf & vbCrLf)
+        txt_shortcode_get_result.AppendText(dsOptions.GetXml & vbCrLf & vbCrLf)
         txt_shortcode_get_result.AppendText("Output:" & vbCrLf)
 
         Using api As New MyAPI_Fix
-            txt_shortcode_get_result.AppendText(api.ShortCode_Get_DS_STR(txt_username.Text, txt_password.Text, dsReply))
+            txt_shortcode_get_result.AppendText(api.ShortCode_Get_DS_STR(txt_username.Text, txt_password.Text, dsOptions))
         End Using
     End Sub
 
@@ -922,7 +922,7 @@ Public Class Form1
     End Sub
 
     Private Sub but_groups_list_ds_ds_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles but_groups_list_ds_ds.Click
-        Dim dsReply As New DataSet("options")
+        Dim dsOptions As New DataSet("options")
         Dim dtSetting As New DataTable("settings")
         dtSetting.Columns.Add("cols_returned")
         dtSetting.Columns.Add("date_format")
@@ -930,19 +930,19 @@ Public Class Form1
         setSetting("cols_returned") = "groupname,groupdesc,groupcreated"
         setSetting("date_format") = "yyyyMMddHHmmss"
         dtSetting.Rows.Add(setSetting)
-        dsReply.Tables.Add(dtSetting)
+        dsOptions.Tables.Add(dtSetting)
 
         txt_groups_list_result.Text = "Input:" & vbCrLf
-        txt_groups_list_result.AppendText(dsReply.GetXml & vbCrLf & vbCrLf)
+        txt_groups_list_result.AppendText(dsOptions.GetXml & vbCrLf & vbCrLf)
         txt_groups_list_result.AppendText("Output:" & vbCrLf)
 
         Using api As New MyAPI_Fix
-            txt_groups_list_result.AppendText(api.Groups_List_DS_DS(txt_username.Text, txt_password.Text, dsReply).GetXml)
+            txt_groups_list_result.AppendText(api.Groups_List_DS_DS(txt_username.Text, txt_password.Text, dsOptions).GetXml)
         End Using
     End Sub
 
     Private Sub but_groups_list_ds_str_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles but_groups_list_ds_str.Click
-        Dim dsReply As New DataSet("options")
+        Dim dsOptions As New DataSet("options")
         Dim dtSetting As New DataTable("settings")
         dtSetting.Columns.Add("cols_returned")
         dtSetting.Columns.Add("date_format")
@@ -950,14 +950,14 @@ Public Class Form1
         setSetting("cols_returned") = "groupname,groupdesc,groupcreated"
         setSetting("date_format") = "yyyyMMddHHmmss"
         dtSetting.Rows.Add(setSetting)
-        dsReply.Tables.Add(dtSetting)
+        dsOptions.Tables.Add(dtSetting)
 
         txt_groups_list_result.Text = "Input:" & vbCrLf
-        txt_groups_list_result.AppendText(dsReply.GetXml & vbCrLf & vbCrLf)
+        txt_groups_list_result.AppendText(dsOptions.GetXml & vbCrLf & vbCrLf)
         txt_groups_list_result.AppendText("Output:" & vbCrLf)
 
         Using api As New MyAPI_Fix
-            txt_groups_list_result.AppendText(api.Groups_List_DS_STR(txt_username.Text, txt_password.Text, dsReply))
+            txt_groups_list_result.AppendText(api.Groups_List_DS_STR(txt_username.Text, txt_password.Text, dsOptions))
         End Using
     End Sub
 
