@@ -28,8 +28,7 @@ Public Class ApiTests
             AddHandler client.Credits_DSCompleted, Sub(sender, e) completed.SetResult(e)
             client.Credits_DSAsync(User, Password)
 
-            Assert.Same(completed.Task, Await Task.WhenAny(completed.Task, Task.Delay(10000)))
-            Dim args As Credits_DSCompletedEventArgs = Await completed.Task
+            Dim args As Credits_DSCompletedEventArgs = Await Finished(completed)
             Assert.Equal("100", args.Result.Tables("credits").Rows(0)("balance"))
         End Using
     End Function
@@ -41,8 +40,7 @@ Public Class ApiTests
             AddHandler client.Credits_STRCompleted, Sub(sender, e) completed.SetResult(e)
             client.Credits_STRAsync(User, "wrong")
 
-            Assert.Same(completed.Task, Await Task.WhenAny(completed.Task, Task.Delay(10000)))
-            Dim args As Credits_STRCompletedEventArgs = Await completed.Task
+            Dim args As Credits_STRCompletedEventArgs = Await Finished(completed)
             Assert.Contains("Invalid Username or Password", Assert.IsType(Of SoapException)(args.Error).Message)
             Assert.Throws(Of Reflection.TargetInvocationException)(Function() args.Result)
         End Using
@@ -57,8 +55,7 @@ Public Class ApiTests
             client.Sent_STR_ZIPAsync(User, Password, "<sent />", state)
             client.CancelAsync(state)
 
-            Assert.Same(completed.Task, Await Task.WhenAny(completed.Task, Task.Delay(10000)))
-            Dim args As Sent_STR_ZIPCompletedEventArgs = Await completed.Task
+            Dim args As Sent_STR_ZIPCompletedEventArgs = Await Finished(completed)
             Assert.True(args.Cancelled)
             Assert.Same(state, args.UserState)
         End Using
@@ -77,5 +74,11 @@ Public Class ApiTests
             Assert.True(client.UseDefaultCredentials)
         End Using
     End Sub
+
+    ''' <summary>The Completed event's arguments, once the event has fired within ten seconds.</summary>
+    Private Shared Async Function Finished(Of T)(ByVal completed As TaskCompletionSource(Of T)) As Task(Of T)
+        Assert.Same(completed.Task, Await Task.WhenAny(completed.Task, Task.Delay(10000)))
+        Return Await completed.Task
+    End Function
 
 End Class
